@@ -8,7 +8,7 @@ Partial Public Class Form1
 	''' All model buttons and both start buttons are hidden and disabled, so the model cannot be
 	''' changed after the next step starts.
 	''' </summary>
-	Private Sub btnStartApp_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartApp_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartApp_Next.Click
         btnRadioModel1.Enabled = False
         btnRadioModel1.Visible = False
 		btnRadioModel2.Enabled = False
@@ -36,7 +36,7 @@ Partial Public Class Form1
     ''' The timer is stopped and the port closed before End, because End ends the program without
     ''' running any more form code.
     ''' </summary>
-    Private Sub btnStartApp_Quit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnStartApp_Quit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartApp_Quit.Click
         tmrTimer2.Stop()
         CloseCommPort()
         End
@@ -46,7 +46,7 @@ Partial Public Class Form1
 	''' Each model handler sets all eight Checked values, so exactly one model is ever checked and
 	''' StartAppIgnitionOn picks one file.
 	''' </summary>
-	Private Sub btnRadioModel1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel1.Click
 		btnRadioModel1.Checked = True
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -57,7 +57,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel2.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = True
 		btnRadioModel3.Checked = False
@@ -68,7 +68,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel3.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = True
@@ -79,7 +79,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel4.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -90,7 +90,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel5.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -101,7 +101,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel6.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -112,7 +112,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel7.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -123,7 +123,7 @@ Partial Public Class Form1
 		btnRadioModel8.Checked = False
 	End Sub
 
-	Private Sub btnRadioModel8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnRadioModel8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnRadioModel8.Click
 		btnRadioModel1.Checked = False
 		btnRadioModel2.Checked = False
 		btnRadioModel3.Checked = False
@@ -169,7 +169,7 @@ Partial Public Class Form1
 
 	End Sub
 
-	Private Sub btnStartAppIgnitionOn_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppIgnitionOn_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppIgnitionOn_Next.Click
         btnStartAppIgnitionOn_Next.Visible = False
         btnStartAppIgnitionOn_Back.Visible = False
         btnStartAppIgnitionOn_Next.Enabled = False
@@ -178,7 +178,7 @@ Partial Public Class Form1
         StartAppServiceMode()
     End Sub
 
-	Private Sub btnStartAppIgnitionOn_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppIgnitionOn_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppIgnitionOn_Back.Click
         btnStartAppIgnitionOn_Next.Visible = False
         btnStartAppIgnitionOn_Back.Visible = False
         btnStartAppIgnitionOn_Next.Enabled = False
@@ -212,7 +212,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' Retry clears the error text and tries again on the same cable and unit.
 	''' </summary>
-	Private Sub btnStartAppServiceMode_Retry_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppServiceMode_Retry_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppServiceMode_Retry.Click
 		btnStartAppServiceMode_Retry.Visible = False
 		btnStartAppServiceMode_NewUnit.Visible = False
 		btnStartAppServiceMode_Retry.Enabled = False
@@ -225,7 +225,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' Service mode was not entered, so the wizard starts over without calling ECU_ShutDown.
 	''' </summary>
-	Private Sub btnStartAppServiceMode_NewUnit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppServiceMode_NewUnit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppServiceMode_NewUnit.Click
 		btnStartAppServiceMode_Retry.Visible = False
 		btnStartAppServiceMode_NewUnit.Visible = False
 		btnStartAppServiceMode_Retry.Enabled = False
@@ -305,7 +305,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' The ECU is in service mode at this point, so it is shut down before the wizard restarts.
 	''' </summary>
-	Private Sub btnStartAppReadModelNumber_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppReadModelNumber_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppReadModelNumber_Next.Click
         btnStartAppReadModelNumber_Next.Visible = False
         btnStartAppReadModelNumber_Back.Visible = False
         btnStartAppReadModelNumber_Next.Enabled = False
@@ -314,7 +314,7 @@ Partial Public Class Form1
         StartApp()
     End Sub
 
-	Private Sub btnStartAppReadModelNumber_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppReadModelNumber_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppReadModelNumber_Back.Click
         btnStartAppReadModelNumber_Next.Visible = False
         btnStartAppReadModelNumber_Back.Visible = False
         btnStartAppReadModelNumber_Next.Enabled = False
@@ -379,7 +379,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' The vehicle has been told to turn off. The ECU is shut down before the wizard restarts.
 	''' </summary>
-	Private Sub btnStartAppGetAllFaults_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppGetAllFaults_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppGetAllFaults_Next.Click
         btnStartAppGetAllFaults_Next.Visible = False
         btnStartAppGetAllFaults_Back.Visible = False
         btnStartAppGetAllFaults_Next.Enabled = False
@@ -388,7 +388,7 @@ Partial Public Class Form1
         StartApp()
 	End Sub
 
-	Private Sub btnStartAppGetAllFaults_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppGetAllFaults_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppGetAllFaults_Back.Click
         btnStartAppGetAllFaults_Next.Visible = False
         btnStartAppGetAllFaults_Back.Visible = False
         btnStartAppGetAllFaults_Next.Enabled = False
@@ -456,7 +456,7 @@ Partial Public Class Form1
 
     End Sub
 
-	Private Sub btnStartAppCheckPS_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppCheckPS_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppCheckPS_Next.Click
         btnStartAppCheckPS_Next.Visible = False
         btnStartAppCheckPS_Back.Visible = False
         btnStartAppCheckPS_Next.Enabled = False
@@ -464,7 +464,7 @@ Partial Public Class Form1
         StartApp()
     End Sub
 
-	Private Sub btnStartAppCheckPS_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnStartAppCheckPS_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnStartAppCheckPS_Back.Click
         btnStartAppCheckPS_Next.Visible = False
         btnStartAppCheckPS_Back.Visible = False
         btnStartAppCheckPS_Next.Enabled = False
@@ -543,7 +543,7 @@ Partial Public Class Form1
 
 	End Sub
 
-	Private Sub btnDiagnostic_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnDiagnostic_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDiagnostic.Click
         btnCalibration.Visible = False
         btnCalibration.Enabled = False
         btnDiagnostic.Visible = False
@@ -553,7 +553,7 @@ Partial Public Class Form1
 		Diagnostic()
 	End Sub
 
-	Private Sub btnCalibration_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnCalibration_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalibration.Click
         btnCalibration.Visible = False
         btnCalibration.Enabled = False
         btnDiagnostic.Visible = False
@@ -566,7 +566,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' Done leaves service mode through ECU_ShutDown before returning to model selection.
 	''' </summary>
-	Private Sub btnCalDiagDone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnCalDiagDone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalDiagDone.Click
 		btnCalibration.Visible = False
 		btnCalibration.Enabled = False
 		btnDiagnostic.Visible = False
@@ -677,7 +677,7 @@ Partial Public Class Form1
     ''' Next and Back both return to the level-surface question, so the technician confirms it
     ''' again.
     ''' </summary>
-    Private Sub btnCalibration1_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnCalibration1_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalibration1_Next.Click
         btnCalibration1_Next.Visible = False
         btnCalibration1_Back.Visible = False
         btnCalibration1_Next.Enabled = False

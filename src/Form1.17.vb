@@ -47,7 +47,7 @@ Partial Public Class Form1
     End Sub
    
 
-    Private Sub btnCalibration3_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCalibration3_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibration3_Next.Click
         'Runs when user selects Next in Calibration step #3.  Checks the ride height at each corner and decides if
         'factory calibration is OK to proceed or requires a new calibration.
         btnCalibration3_Next.Visible = False

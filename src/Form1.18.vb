@@ -437,7 +437,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnCalibration19_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnCalibration19_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalibration19_Next.Click
 		
 		btnCalibration19_Next.Visible = False
 		btnCalibration19_Back.Visible = False
@@ -526,7 +526,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnCalibration21_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnCalibration21_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalibration21_Next.Click
 		
 		btnCalibration21_Next.Visible = False
 		btnCalibration21_Back.Visible = False
@@ -537,7 +537,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnCalibration21_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnCalibration21_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalibration21_Back.Click
 		
 		btnCalibration21_Next.Visible = False
 		btnCalibration21_Back.Visible = False
@@ -669,7 +669,7 @@ Partial Public Class Form1
 	''' Each menu handler hides all four menu buttons before opening its branch, including those
 	''' Diagnostic did not show because the unit lacks them.
 	''' </summary>
-	Private Sub btnAccelerometers_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnAccelerometers_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnAccelerometers.Click
 		
 		btnPressureSensors.Visible = False
 		btnPressureSensors.Enabled = False
@@ -684,7 +684,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnHeightSensors_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnHeightSensors_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnHeightSensors.Click
 		
 		btnPressureSensors.Visible = False
 		btnPressureSensors.Enabled = False
@@ -699,7 +699,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnPressureSensors_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnPressureSensors_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnPressureSensors.Click
 		
 		btnPressureSensors.Visible = False
 		btnPressureSensors.Enabled = False
@@ -714,7 +714,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnDiagnostics_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnDiagnostics_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDiagnostics_Back.Click
 		
 		
 		btnPressureSensors.Visible = False
@@ -756,7 +756,7 @@ Partial Public Class Form1
 		
 	End Sub
 	
-	Private Sub btnD_HSNMU0_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSNMU0_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSNMU0_Yes.Click
 		
 		btnD_HSNMU0_Yes.Visible = False
 		btnD_HSNMU0_No.Visible = False

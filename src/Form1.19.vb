@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' step method, which shows and enables its own. That way only the current step's buttons
     ''' respond. No here skips the sensor checks and goes to D_HSOOR0.
     ''' </summary>
-    Private Sub btnD_HSNMU0_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU0_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU0_No.Click
 
         Me.btnD_HSNMU0_Yes.Visible = False
         Me.btnD_HSNMU0_No.Visible = False
@@ -25,7 +25,7 @@ Partial Public Class Form1
         D_HSOOR0()
 
     End Sub
-    Private Sub btnD_HSNMU0_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU0_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU0_Back.Click
 
         Me.btnD_HSNMU0_Yes.Visible = False
         Me.btnD_HSNMU0_No.Visible = False
@@ -65,7 +65,7 @@ Partial Public Class Form1
         Me.btnLower.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU1_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU1_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU1_Next.Click
 
         ' Lower is hidden with the step buttons so it cannot be pressed on later steps. Back below
         ' does the same.
@@ -79,7 +79,7 @@ Partial Public Class Form1
         D_HSNMU2()
 
     End Sub
-    Private Sub btnD_HSNMU1_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU1_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU1_Back.Click
 
         Me.btnD_HSNMU1_Next.Visible = False
         Me.btnD_HSNMU1_Back.Visible = False
@@ -108,7 +108,7 @@ Partial Public Class Form1
         strStep = "D_HSNMU2"
 
     End Sub
-    Private Sub btnD_HSNMU2_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU2_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU2_Yes.Click
 
         Me.btnD_HSNMU2_Yes.Visible = False
         Me.btnD_HSNMU2_No.Visible = False
@@ -120,7 +120,7 @@ Partial Public Class Form1
         D_HSNMU3()
 
     End Sub
-    Private Sub btnD_HSNMU2_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU2_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU2_No.Click
 
         Me.btnD_HSNMU2_Yes.Visible = False
         Me.btnD_HSNMU2_No.Visible = False
@@ -132,7 +132,7 @@ Partial Public Class Form1
         D_HSNMU8()
 
     End Sub
-    Private Sub btnD_HSNMU2_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU2_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU2_Back.Click
 
         Me.btnD_HSNMU2_Yes.Visible = False
         Me.btnD_HSNMU2_No.Visible = False
@@ -164,7 +164,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU3_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU3_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU3_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU3_Next.Click
 
         Me.btnD_HSNMU3_Next.Visible = False
         Me.btnD_HSNMU3_Back.Visible = False
@@ -174,7 +174,7 @@ Partial Public Class Form1
         D_HSNMU4()
 
     End Sub
-    Private Sub btnD_HSNMU3_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU3_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU3_Back.Click
 
         Me.btnD_HSNMU3_Next.Visible = False
         Me.btnD_HSNMU3_Back.Visible = False
@@ -200,7 +200,7 @@ Partial Public Class Form1
         strStep = "D_HSNMU4"
 
     End Sub
-    Private Sub btnD_HSNMU4_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU4_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU4_Yes.Click
 
         Me.btnD_HSNMU4_Yes.Visible = False
         Me.btnD_HSNMU4_No.Visible = False
@@ -213,7 +213,7 @@ Partial Public Class Form1
         D_HSNMU5()
 
     End Sub
-    Private Sub btnD_HSNMU4_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU4_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU4_No.Click
 
         Me.btnD_HSNMU4_Yes.Visible = False
         Me.btnD_HSNMU4_No.Visible = False
@@ -226,7 +226,7 @@ Partial Public Class Form1
         D_HSNMU8()
 
     End Sub
-    Private Sub btnD_HSNMU4_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU4_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU4_Back.Click
 
         Me.btnD_HSNMU4_Yes.Visible = False
         Me.btnD_HSNMU4_No.Visible = False
@@ -253,7 +253,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU5_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU5_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU5_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU5_Next.Click
 
         Me.btnD_HSNMU5_Next.Visible = False
         Me.btnD_HSNMU5_Back.Visible = False
@@ -263,7 +263,7 @@ Partial Public Class Form1
         D_HSNMU6()
 
     End Sub
-    Private Sub btnD_HSNMU5_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU5_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU5_Back.Click
 
         Me.btnD_HSNMU5_Next.Visible = False
         Me.btnD_HSNMU5_Back.Visible = False
@@ -291,7 +291,7 @@ Partial Public Class Form1
         Me.btnRaise.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU6_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU6_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU6_Next.Click
 
         Me.btnD_HSNMU6_Next.Visible = False
         Me.btnD_HSNMU6_Back.Visible = False
@@ -304,7 +304,7 @@ Partial Public Class Form1
         D_HSNMU7()
 
     End Sub
-    Private Sub btnD_HSNMU6_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU6_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU6_Back.Click
 
         Me.btnD_HSNMU6_Next.Visible = False
         Me.btnD_HSNMU6_Back.Visible = False
@@ -335,7 +335,7 @@ Partial Public Class Form1
         strStep = "D_HSNMU7"
 
     End Sub
-    Private Sub btnD_HSNMU7_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU7_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU7_Yes.Click
 
         Me.btnD_HSNMU7_Yes.Visible = False
         Me.btnD_HSNMU7_No.Visible = False
@@ -349,7 +349,7 @@ Partial Public Class Form1
         D_HSNMU_Done()
 
     End Sub
-    Private Sub btnD_HSNMU7_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU7_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU7_No.Click
 
         Me.btnD_HSNMU7_Yes.Visible = False
         Me.btnD_HSNMU7_No.Visible = False
@@ -361,7 +361,7 @@ Partial Public Class Form1
         D_HSNMU8()
 
     End Sub
-    Private Sub btnD_HSNMU7_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU7_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU7_Back.Click
 
         Me.btnD_HSNMU7_Yes.Visible = False
         Me.btnD_HSNMU7_No.Visible = False
@@ -389,7 +389,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU8_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU8_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU8_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU8_Next.Click
 
         Me.btnD_HSNMU8_Next.Visible = False
         Me.btnD_HSNMU8_Back.Visible = False
@@ -400,7 +400,7 @@ Partial Public Class Form1
         D_HSNMU9()
 
     End Sub
-    Private Sub btnD_HSNMU8_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU8_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU8_Back.Click
 
         Me.btnD_HSNMU8_Next.Visible = False
         Me.btnD_HSNMU8_Back.Visible = False
@@ -441,7 +441,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU9_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU9_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU9_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU9_Next.Click
 
         Me.btnD_HSNMU9_Next.Visible = False
         Me.btnD_HSNMU9_Back.Visible = False
@@ -473,7 +473,7 @@ Partial Public Class Form1
         D_HSNMU10()
 
     End Sub
-    Private Sub btnD_HSNMU9_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU9_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU9_Back.Click
 
         Me.btnD_HSNMU9_Next.Visible = False
         Me.btnD_HSNMU9_Back.Visible = False
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU10_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU10_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU10_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU10_Yes.Click
 
         Me.btnD_HSNMU10_Yes.Visible = False
         Me.btnD_HSNMU10_No.Visible = False
@@ -519,7 +519,7 @@ Partial Public Class Form1
         D_HSNMU11()
 
     End Sub
-    Private Sub btnD_HSNMU10_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU10_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU10_No.Click
 
         Me.btnD_HSNMU10_Yes.Visible = False
         Me.btnD_HSNMU10_No.Visible = False
@@ -532,7 +532,7 @@ Partial Public Class Form1
         D_HSNMU13()
 
     End Sub
-    Private Sub btnD_HSNMU10_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU10_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU10_Back.Click
 
         Me.btnD_HSNMU10_Yes.Visible = False
         Me.btnD_HSNMU10_No.Visible = False
@@ -555,7 +555,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU11_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU11_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU11_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU11_Next.Click
 
         Me.btnD_HSNMU11_Next.Visible = False
         Me.btnD_HSNMU11_Back.Visible = False
@@ -565,7 +565,7 @@ Partial Public Class Form1
         D_HSNMU12()
 
     End Sub
-    Private Sub btnD_HSNMU11_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU11_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU11_Back.Click
 
         Me.btnD_HSNMU11_Next.Visible = False
         Me.btnD_HSNMU11_Back.Visible = False
@@ -591,7 +591,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU12_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU12_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU12_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU12_Yes.Click
 
         Me.btnD_HSNMU12_Yes.Visible = False
         Me.btnD_HSNMU12_No.Visible = False
@@ -605,7 +605,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub btnD_HSNMU12_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU12_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU12_No.Click
 
         Me.btnD_HSNMU12_Yes.Visible = False
         Me.btnD_HSNMU12_No.Visible = False
@@ -618,7 +618,7 @@ Partial Public Class Form1
         D_HSNMU14()
 
     End Sub
-    Private Sub btnD_HSNMU12_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU12_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU12_Back.Click
 
         Me.btnD_HSNMU12_Yes.Visible = False
         Me.btnD_HSNMU12_No.Visible = False
@@ -653,7 +653,7 @@ Partial Public Class Form1
         Me.btnD_HSNMU13_Back.Enabled = True
 
     End Sub
-    Private Sub btnD_HSNMU13_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU13_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU13_Yes.Click
 
         Me.btnD_HSNMU13_Yes.Visible = False
         Me.btnD_HSNMU13_No.Visible = False
@@ -666,7 +666,7 @@ Partial Public Class Form1
         D_HSNMU19()
 
     End Sub
-    Private Sub btnD_HSNMU13_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU13_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU13_No.Click
 
         Me.btnD_HSNMU13_Yes.Visible = False
         Me.btnD_HSNMU13_No.Visible = False
@@ -679,7 +679,7 @@ Partial Public Class Form1
         D_HSNMU17()
 
     End Sub
-    Private Sub btnD_HSNMU13_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU13_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU13_Back.Click
 
         Me.btnD_HSNMU13_Yes.Visible = False
         Me.btnD_HSNMU13_No.Visible = False

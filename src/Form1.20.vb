@@ -35,7 +35,7 @@ Partial Public Class Form1
 
         strStep = "D_HSNMU14"
     End Sub
-    Private Sub btnD_HSNMU14_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU14_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU14_Next.Click
         ' Each exit handler hides its own step's buttons before calling the next step, which shows
         ' its own. Skipping this leaves old Next and Back buttons clickable next to the new ones.
         btnD_HSNMU14_Next.Visible = False
@@ -45,7 +45,7 @@ Partial Public Class Form1
 
         D_HSNMU16()
     End Sub
-    Private Sub btnD_HSNMU14_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU14_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU14_Back.Click
         btnD_HSNMU14_Next.Visible = False
         btnD_HSNMU14_Back.Visible = False
         btnD_HSNMU14_Next.Enabled = False
@@ -80,7 +80,7 @@ Partial Public Class Form1
 
         strStep = "D_HSNMU15"
     End Sub
-    Private Sub btnD_HSNMU15_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU15_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU15_Next.Click
         btnD_HSNMU15_Next.Visible = False
         btnD_HSNMU15_Back.Visible = False
         btnD_HSNMU15_Next.Enabled = False
@@ -88,7 +88,7 @@ Partial Public Class Form1
 
         D_HSNMU16()
     End Sub
-    Private Sub btnD_HSNMU15_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU15_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU15_Back.Click
         btnD_HSNMU15_Next.Visible = False
         btnD_HSNMU15_Back.Visible = False
         btnD_HSNMU15_Next.Enabled = False
@@ -118,7 +118,7 @@ Partial Public Class Form1
         btnRaise.Visible = True
         btnRaise.Enabled = True
     End Sub
-    Private Sub btnD_HSNMU16_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU16_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU16_Next.Click
         btnD_HSNMU16_Next.Visible = False
         btnD_HSNMU16_Back.Visible = False
         btnD_HSNMU16_Next.Enabled = False
@@ -131,7 +131,7 @@ Partial Public Class Form1
 
         D_HSNMU18()
     End Sub
-    Private Sub btnD_HSNMU16_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU16_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU16_Back.Click
         btnD_HSNMU16_Next.Visible = False
         btnD_HSNMU16_Back.Visible = False
         btnD_HSNMU16_Next.Enabled = False
@@ -181,7 +181,7 @@ Partial Public Class Form1
         ' any unrecognised value.
         strStep = "D_HSNMU17"
     End Sub
-    Private Sub btnD_HSNMU17_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU17_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU17_Next.Click
         btnD_HSNMU17_Next.Visible = False
         btnD_HSNMU17_Back.Visible = False
         btnD_HSNMU17_Next.Enabled = False
@@ -189,7 +189,7 @@ Partial Public Class Form1
 
         D_HSNMU16()
     End Sub
-    Private Sub btnD_HSNMU17_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU17_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU17_Back.Click
         btnD_HSNMU17_Next.Visible = False
         btnD_HSNMU17_Back.Visible = False
         btnD_HSNMU17_Next.Enabled = False
@@ -209,7 +209,7 @@ Partial Public Class Form1
         btnD_HSNMU18_No.Enabled = True
         btnD_HSNMU18_Back.Enabled = True
     End Sub
-    Private Sub btnD_HSNMU18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU18_Yes.Click
         btnD_HSNMU18_Yes.Visible = False
         btnD_HSNMU18_No.Visible = False
         btnD_HSNMU18_Back.Visible = False
@@ -220,7 +220,7 @@ Partial Public Class Form1
         ' Yes finishes the height-sensor check. D_HSNMU_Done clears the corner and step state.
         D_HSNMU_Done()
     End Sub
-    Private Sub btnD_HSNMU18_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU18_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU18_No.Click
         btnD_HSNMU18_Yes.Visible = False
         btnD_HSNMU18_No.Visible = False
         btnD_HSNMU18_Back.Visible = False
@@ -231,7 +231,7 @@ Partial Public Class Form1
         ' No restarts at D_HSNMU0 without clearing strCorner, so the same corner is checked again.
         D_HSNMU0()
     End Sub
-    Private Sub btnD_HSNMU18_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU18_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU18_Back.Click
         btnD_HSNMU18_Yes.Visible = False
         btnD_HSNMU18_No.Visible = False
         btnD_HSNMU18_Back.Visible = False
@@ -269,7 +269,7 @@ Partial Public Class Form1
         btnD_HSNMU19_Next.Enabled = True
         btnD_HSNMU19_Back.Enabled = True
     End Sub
-    Private Sub btnD_HSNMU19_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU19_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU19_Next.Click
         btnD_HSNMU19_Next.Visible = False
         btnD_HSNMU19_Back.Visible = False
         btnD_HSNMU19_Next.Enabled = False
@@ -277,7 +277,7 @@ Partial Public Class Form1
 
         D_HSNMU_Done()
     End Sub
-    Private Sub btnD_HSNMU19_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSNMU19_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSNMU19_Back.Click
         btnD_HSNMU19_Next.Visible = False
         btnD_HSNMU19_Back.Visible = False
         btnD_HSNMU19_Next.Enabled = False
@@ -350,7 +350,7 @@ Partial Public Class Form1
         btnD_PSNMU1_No.Enabled = True
         btnD_PSNMU1_Back.Enabled = True
     End Sub
-    Private Sub btnD_PSNMU1_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU1_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU1_Yes.Click
         btnD_PSNMU1_Yes.Visible = False
         btnD_PSNMU1_No.Visible = False
         btnD_PSNMU1_Back.Visible = False
@@ -402,7 +402,7 @@ Partial Public Class Form1
         ' "D_PSNMU7" is treated specially there.
         strStep = "D_PSNMU2"
     End Sub
-    Private Sub btnD_PSNMU2_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU2_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU2_Yes.Click
         btnD_PSNMU2_Yes.Visible = False
         btnD_PSNMU2_No.Visible = False
         btnD_PSNMU2_Back.Visible = False
@@ -527,7 +527,7 @@ Partial Public Class Form1
         ' that is not "D_PSNMU7".
         strStep = "D_PSNMU6"
     End Sub
-    Private Sub btnD_PSNMU6_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU6_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU6_Yes.Click
         btnD_PSNMU6_Yes.Visible = False
         btnD_PSNMU6_No.Visible = False
         btnD_PSNMU6_Back.Visible = False
@@ -577,7 +577,7 @@ Partial Public Class Form1
         ' This value is the only one that makes Back from D_PSNMU0 return to this step.
         strStep = "D_PSNMU7"
     End Sub
-    Private Sub btnD_PSNMU7_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU7_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU7_Yes.Click
         btnD_PSNMU7_Yes.Visible = False
         btnD_PSNMU7_No.Visible = False
         btnD_PSNMU7_Back.Visible = False

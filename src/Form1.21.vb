@@ -76,7 +76,7 @@ Partial Public Class Form1
         btnD_PSNMU9_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU9_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU9_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU9_Yes.Click
         btnD_PSNMU9_Yes.Visible = False
         btnD_PSNMU9_No.Visible = False
         btnD_PSNMU9_Back.Visible = False
@@ -121,7 +121,7 @@ Partial Public Class Form1
         btnD_PSNMU10_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU10_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU10_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU10_Yes.Click
         btnD_PSNMU10_Yes.Visible = False
         btnD_PSNMU10_No.Visible = False
         btnD_PSNMU10_Back.Visible = False
@@ -201,7 +201,7 @@ Partial Public Class Form1
         btnD_PSNMU12_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU12_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU12_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU12_Yes.Click
         btnD_PSNMU12_Yes.Visible = False
         btnD_PSNMU12_No.Visible = False
         btnD_PSNMU12_Back.Visible = False
@@ -377,7 +377,7 @@ Partial Public Class Form1
         btnD_PSNMU17_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU17_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU17_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU17_Yes.Click
         btnD_PSNMU17_Yes.Visible = False
         btnD_PSNMU17_No.Visible = False
         btnD_PSNMU17_Back.Visible = False
@@ -422,7 +422,7 @@ Partial Public Class Form1
         strStep = "D_PSNMU18"
     End Sub
 
-    Private Sub btnD_PSNMU18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU18_Yes.Click
         btnD_PSNMU18_Yes.Visible = False
         btnD_PSNMU18_No.Visible = False
         btnD_PSNMU18_Back.Visible = False
@@ -504,7 +504,7 @@ Partial Public Class Form1
         btnD_PSNMU20_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU20_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU20_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU20_Yes.Click
         btnD_PSNMU20_Yes.Visible = False
         btnD_PSNMU20_No.Visible = False
         btnD_PSNMU20_Back.Visible = False
@@ -527,7 +527,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Back from the relay ground check returns to the fuse question in step 9.
     ''' </summary>
-    Private Sub btnD_PSNMU20_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU20_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU20_Back.Click
         btnD_PSNMU20_Yes.Visible = False
         btnD_PSNMU20_No.Visible = False
         btnD_PSNMU20_Back.Visible = False

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' only one step's buttons are live at a time. It also keeps a shared control such as btnLower,
     ''' turned on by the next step, from being switched off again.
     ''' </summary>
-    Private Sub btnD_PSNMU21_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU21_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU21_Yes.Click
         btnD_PSNMU21_Yes.Visible = False
         btnD_PSNMU21_No.Visible = False
         btnD_PSNMU21_Back.Visible = False
@@ -56,7 +56,7 @@ Partial Public Class Form1
         btnD_PSNMU22_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_PSNMU22_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_PSNMU22_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_PSNMU22_Yes.Click
         btnD_PSNMU22_Yes.Visible = False
         btnD_PSNMU22_No.Visible = False
         btnD_PSNMU22_Back.Visible = False

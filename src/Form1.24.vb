@@ -71,7 +71,7 @@ Partial Public Class Form1
         D_HSOOR5()
 	End Sub
 	
-	Private Sub btnD_HSOOR0_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR0_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR0_No.Click
         btnD_HSOOR0_Yes.Visible = False
         btnD_HSOOR0_No.Visible = False
         btnD_HSOOR0_Back.Visible = False
@@ -81,7 +81,7 @@ Partial Public Class Form1
         D_HSOOR1()
 	End Sub
 	
-	Private Sub btnD_HSOOR0_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR0_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR0_Back.Click
         btnD_HSOOR0_Yes.Visible = False
         btnD_HSOOR0_No.Visible = False
         btnD_HSOOR0_Back.Visible = False
@@ -152,7 +152,7 @@ Partial Public Class Form1
         strStep = "D_HSOOR2"
 	End Sub
 	
-	Private Sub btnD_HSOOR2_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR2_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR2_Yes.Click
         btnD_HSOOR2_Yes.Visible = False
         btnD_HSOOR2_No.Visible = False
         btnD_HSOOR2_Back.Visible = False
@@ -191,7 +191,7 @@ Partial Public Class Form1
         btnD_HSOOR3_Back.Enabled = True
 	End Sub
 	
-	Private Sub btnD_HSOOR3_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR3_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR3_Next.Click
         btnD_HSOOR3_Next.Visible = False
         btnD_HSOOR3_Back.Visible = False
         btnD_HSOOR3_Next.Enabled = False
@@ -258,7 +258,7 @@ Partial Public Class Form1
         D_HSOOR6()
 	End Sub
 	
-	Private Sub btnD_HSOOR5_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR5_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR5_No.Click
         btnD_HSOOR5_Yes.Visible = False
         btnD_HSOOR5_No.Visible = False
         btnD_HSOOR5_Back.Visible = False
@@ -296,7 +296,7 @@ Partial Public Class Form1
         btnD_HSOOR6_Back.Enabled = True
 	End Sub
 	
-	Private Sub btnD_HSOOR6_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR6_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR6_Yes.Click
         btnD_HSOOR6_Yes.Visible = False
         btnD_HSOOR6_No.Visible = False
         btnD_HSOOR6_Back.Visible = False
@@ -306,7 +306,7 @@ Partial Public Class Form1
         D_HSOOR7()
 	End Sub
 	
-	Private Sub btnD_HSOOR6_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR6_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR6_No.Click
         btnD_HSOOR6_Yes.Visible = False
         btnD_HSOOR6_No.Visible = False
         btnD_HSOOR6_Back.Visible = False
@@ -316,7 +316,7 @@ Partial Public Class Form1
         D_HSOOR11()
 	End Sub
 	
-	Private Sub btnD_HSOOR6_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR6_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR6_Back.Click
         btnD_HSOOR6_Yes.Visible = False
         btnD_HSOOR6_No.Visible = False
         btnD_HSOOR6_Back.Visible = False
@@ -345,7 +345,7 @@ Partial Public Class Form1
         D_HSOOR8()
 	End Sub
 	
-	Private Sub btnD_HSOOR7_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR7_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR7_Back.Click
         btnD_HSOOR7_Next.Visible = False
         btnD_HSOOR7_Back.Visible = False
         btnD_HSOOR7_Next.Enabled = False
@@ -367,7 +367,7 @@ Partial Public Class Form1
         btnD_HSOOR8_Back.Enabled = True
 	End Sub
 	
-	Private Sub btnD_HSOOR8_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR8_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR8_Yes.Click
         btnD_HSOOR8_Yes.Visible = False
         btnD_HSOOR8_No.Visible = False
         btnD_HSOOR8_Back.Visible = False
@@ -387,7 +387,7 @@ Partial Public Class Form1
         D_HSOOR12()
 	End Sub
 	
-	Private Sub btnD_HSOOR8_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR8_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR8_Back.Click
         btnD_HSOOR8_Yes.Visible = False
         btnD_HSOOR8_No.Visible = False
         btnD_HSOOR8_Back.Visible = False
@@ -410,7 +410,7 @@ Partial Public Class Form1
         btnD_HSOOR9_Back.Enabled = True
 	End Sub
 	
-	Private Sub btnD_HSOOR9_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR9_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR9_Yes.Click
         btnD_HSOOR9_Yes.Visible = False
         btnD_HSOOR9_No.Visible = False
         btnD_HSOOR9_Back.Visible = False
@@ -454,7 +454,7 @@ Partial Public Class Form1
         strStep = "D_HSOOR10"
 	End Sub
 	
-	Private Sub btnD_HSOOR10_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR10_Next_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR10_Next.Click
         btnD_HSOOR10_Next.Visible = False
         btnD_HSOOR10_Back.Visible = False
         btnD_HSOOR10_Next.Enabled = False
@@ -510,7 +510,7 @@ Partial Public Class Form1
         btnD_HSOOR12_Back.Enabled = True
 	End Sub
 	
-	Private Sub btnD_HSOOR12_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR12_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR12_Yes.Click
         btnD_HSOOR12_Yes.Visible = False
         btnD_HSOOR12_No.Visible = False
         btnD_HSOOR12_Back.Visible = False
@@ -530,7 +530,7 @@ Partial Public Class Form1
         D_HSOOR17()
 	End Sub
 	
-	Private Sub btnD_HSOOR12_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnD_HSOOR12_Back_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR12_Back.Click
         btnD_HSOOR12_Yes.Visible = False
         btnD_HSOOR12_No.Visible = False
         btnD_HSOOR12_Back.Visible = False

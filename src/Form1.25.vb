@@ -74,7 +74,7 @@ Partial Public Class Form1
         strStep = "D_HSOOR14"
     End Sub
 
-    Private Sub btnD_HSOOR14_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSOOR14_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSOOR14_Next.Click
         btnD_HSOOR14_Next.Visible = False
         btnD_HSOOR14_Back.Visible = False
         btnD_HSOOR14_Next.Enabled = False
@@ -82,7 +82,7 @@ Partial Public Class Form1
         D_HSOOR16()
     End Sub
 
-    Private Sub btnD_HSOOR14_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSOOR14_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSOOR14_Back.Click
         btnD_HSOOR14_Next.Visible = False
         btnD_HSOOR14_Back.Visible = False
         btnD_HSOOR14_Next.Enabled = False
@@ -194,7 +194,7 @@ Partial Public Class Form1
         strStep = "D_HSOOR17"
     End Sub
 
-    Private Sub btnD_HSOOR17_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSOOR17_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSOOR17_Yes.Click
         btnD_HSOOR17_Yes.Visible = False
         btnD_HSOOR17_No.Visible = False
         btnD_HSOOR17_Back.Visible = False
@@ -204,7 +204,7 @@ Partial Public Class Form1
         D_HSOOR14()
     End Sub
 
-    Private Sub btnD_HSOOR17_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSOOR17_No_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSOOR17_No.Click
         btnD_HSOOR17_Yes.Visible = False
         btnD_HSOOR17_No.Visible = False
         btnD_HSOOR17_Back.Visible = False
@@ -243,7 +243,7 @@ Partial Public Class Form1
         btnD_HSOOR18_Back.Enabled = True
     End Sub
 
-    Private Sub btnD_HSOOR18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_HSOOR18_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD_HSOOR18_Yes.Click
         btnD_HSOOR18_Yes.Visible = False
         btnD_HSOOR18_No.Visible = False
         btnD_HSOOR18_Back.Visible = False

@@ -389,7 +389,7 @@ Partial Public Class Form1
     ''' The calibrate buttons are hidden and disabled first, so the store cannot be started a second
     ''' time while ECU_Calibrate runs.
     ''' </summary>
-    Private Sub btnCalibrate_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCalibrate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalibrate.Click, btnCalibrate_HS_Only.Click, btnCalibrate_Accel_Only.Click
         lblProcedure.Text = lblProcedure.Text & vbNewLine & vbNewLine & "WAIT:  Storing calibrations..."
 
         btnCalibration7_Next.Visible = False
@@ -428,7 +428,7 @@ Partial Public Class Form1
     ''' on. The next screen depends on strStep. For any step not listed, including an empty one, the
     ''' wizard does not move on and the button stays disabled.
     ''' </summary>
-    Private Sub btnCompressor_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCompressor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCompressor.Click
         DeactivateInlet = True
         DeactivateExhaust = True
         DeactivateLF = True
@@ -452,7 +452,7 @@ Partial Public Class Form1
     ''' or all four when strCorner is not one of "LF", "RF", "LR" or "RR", including when it is
     ''' empty.
     ''' </summary>
-    Private Sub btnRaise_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRaise_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRaise.MouseDown
         ' InStr with CompareMethod.Text ignores case and returns 0 when the text is absent, so the
         ' caution is appended only once however many times the button is pressed.
         If InStr(1, lblProcedure.Text, "moving", CompareMethod.Text) = 0 Then lblProcedure.Text = lblProcedure.Text & vbNewLine & vbNewLine & "CAUTION: Vehicle moving"
@@ -479,7 +479,7 @@ Partial Public Class Form1
     ''' btnRaise_MouseDown. If strCorner changes between press and release, different valves are
     ''' closed than were opened.
     ''' </summary>
-    Private Sub btnRaise_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRaise_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRaise.MouseUp
         DeactivateInlet = True
         Select Case strCorner
             Case "LF"
@@ -498,7 +498,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub btnLower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLower.MouseDown
         If InStr(1, lblProcedure.Text, "moving", CompareMethod.Text) = 0 Then lblProcedure.Text = lblProcedure.Text & vbNewLine & vbNewLine & "CAUTION: Vehicle moving"
         Select Case strCorner
             Case "LF"
@@ -518,7 +518,7 @@ Partial Public Class Form1
         ActivateExhaust = True
     End Sub
 
-    Private Sub btnLower_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLower_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLower.MouseUp
         DeactivateExhaust = True
         Select Case strCorner
             Case "LF"
@@ -542,97 +542,97 @@ Partial Public Class Form1
     ''' plain raise and lower buttons act on all four corners again afterwards. The reset also
     ''' replaces any corner picked in btnRF_Click.
     ''' </summary>
-    Private Sub btnLF_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLF_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLF_Up.MouseDown
         strCorner = "LF"
         btnRaise_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLF_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLF_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLF_Up.MouseUp
         strCorner = "LF"
         btnRaise_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLF_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLF_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLF_Dn.MouseDown
         strCorner = "LF"
         btnLower_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLF_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLF_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLF_Dn.MouseUp
         strCorner = "LF"
         btnLower_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRF_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRF_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRF_Up.MouseDown
         strCorner = "RF"
         btnRaise_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRF_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRF_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRF_Up.MouseUp
         strCorner = "RF"
         btnRaise_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRF_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRF_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRF_Dn.MouseDown
         strCorner = "RF"
         btnLower_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRF_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRF_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRF_Dn.MouseUp
         strCorner = "RF"
         btnLower_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLR_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLR_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLR_Up.MouseDown
         strCorner = "LR"
         btnRaise_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLR_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLR_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLR_Up.MouseUp
         strCorner = "LR"
         btnRaise_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLR_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLR_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLR_Dn.MouseDown
         strCorner = "LR"
         btnLower_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnLR_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnLR_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnLR_Dn.MouseUp
         strCorner = "LR"
         btnLower_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRR_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRR_Up_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRR_Up.MouseDown
         strCorner = "RR"
         btnRaise_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRR_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRR_Up_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRR_Up.MouseUp
         strCorner = "RR"
         btnRaise_MouseUp(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRR_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRR_Dn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRR_Dn.MouseDown
         strCorner = "RR"
         btnLower_MouseDown(sender, e)
         strCorner = ""
     End Sub
 
-    Private Sub btnRR_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRR_Dn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRR_Dn.MouseUp
         strCorner = "RR"
         btnLower_MouseUp(sender, e)
         strCorner = ""
@@ -642,7 +642,7 @@ Partial Public Class Form1
     ''' The picked corner stays in strCorner for the steps that follow. All four corner buttons are
     ''' hidden so that only one corner can be chosen.
     ''' </summary>
-    Private Sub btnRF_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRF.Click
         strCorner = "RF"
         btnRF.Visible = False
         btnRF.Enabled = False

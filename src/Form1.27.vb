@@ -87,7 +87,7 @@ Partial Public Class Form1
 
 #Region "Buttons"
 
-    Private Sub btnRR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRR.Click
         ' The corner is recorded before any procedure runs, so later steps can read strCorner.
         strCorner = "RR"
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnLR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLR.Click
         strCorner = "LR"
 
         'hide the buttons
@@ -143,7 +143,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnLF_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLF.Click
         strCorner = "LF"
 
         'hide the buttons
@@ -170,7 +170,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
 
         'hide the up and down buttons
         btnUp.Visible = False
@@ -183,7 +183,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
 
         'hide the up and down buttons
         btnUp.Visible = False
@@ -476,6 +476,8 @@ Partial Public Class Form1
         ' Each pass waits about 60 ms, writes any pending valve changes, and refreshes the
         ' readings only every 10th pass, so labels update roughly every 600 ms while valve
         ' requests are acted on within one pass.
+        ' The first DoEvents gives this thread the message queue that the timer it starts needs.
+        Application.DoEvents()
         Do Until UpdateLabels_Active = False
 
             Timer2Flag = False

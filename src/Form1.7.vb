@@ -1,6 +1,16 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        tmrTimer2 = New System.Windows.Forms.Timer
+        AddHandler tmrTimer2.Tick, AddressOf Timer2EventProcessor
+        AddHandler Application.ApplicationExit, AddressOf OnApplicationExit
+        strHelpPath = IO.Path.Combine(Application.StartupPath, "Help") & IO.Path.DirectorySeparatorChar
+        OpenCommPort()
+        StartApp()
+    End Sub
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form1))
         Me.picLogo = New System.Windows.Forms.PictureBox()
