@@ -485,7 +485,12 @@ Partial Public Class Form1
             tmrTimer2.Start()
 
             While Timer2Flag = False
-                Application.DoEvents()
+                Try
+                    Application.DoEvents()
+                Catch ex As InvalidOperationException
+                    ' Under Mono this thread's DoEvents also reads the form's window events, and can
+                    ' meet a window list that the UI thread is changing. The next pass reads on.
+                End Try
             End While
 
             tmrTimer2.Stop()

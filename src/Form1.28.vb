@@ -24,12 +24,12 @@ Partial Public Class Form1
     ''' stays closed, so every ECU call answers -1.
     ''' </summary>
     Private Sub OpenCommPort()
-        Dim strFileLine As String
+        Dim strFileLine As String = ""
         Dim strSettingsINIPath As String = IO.Path.Combine(IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location), "Ralberia.ini")
 
         ResponseByteCounts = New Byte() {1, 0, 0, 4, 8, 4, 2, 1}
         INI_COM_PORT = 1
-        INI_COM_FACTOR = 100
+        INI_COM_FACTOR = 250
         If IO.File.Exists(strSettingsINIPath) Then
             FileOpen(3, strSettingsINIPath, OpenMode.Input, OpenAccess.Read)
             Do While EOF(3) = False

@@ -6,20 +6,24 @@ Public Class Bench
     Implements IDisposable
 
     Private Shared LastPort As Integer = 100
-    Public ReadOnly Form As Form1
+    Public Form As Form1
     Public ReadOnly Port As Integer
     Private Socat As Process
-    ''' <summary>The lines the stand-in told on stderr.</summary>
-    Public ReadOnly Told As New List(Of String)
+    Private ReadOnly Told As New List(Of String)
 
     ''' <param name="Unit">The stand-in's FAMILY MODEL MAJOR MINOR [FAULT ...], or Nothing for no ECU.</param>
-    Public Sub New(ByVal Unit As String)
+    ''' <param name="ShowForm">False leaves making the form to the test.</param>
+    Public Sub New(ByVal Unit As String, Optional ByVal ShowForm As Boolean = True)
         LastPort += 1
         Port = LastPort
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        IO.File.WriteAllLines("Ralberia.ini", {"""INI_COM_PORT = " & Port & """", """INI_COM_FACTOR = 100"""})
+        IO.File.WriteAllLines("Ralberia.ini", {"""INI_COM_PORT = " & Port & """", """INI_COM_FACTOR = 1000"""})
         IO.File.Delete("COM" & Port)
+        For Each ModelFile As String In IO.Directory.GetFiles(".", "model*.ini")
+            IO.File.Delete(ModelFile)
+        Next
         If Unit IsNot Nothing Then StartEcu(Unit)
+        If Not ShowForm Then Exit Sub
         Form = New Form1
         Form.Show()
         Application.DoEvents()
@@ -35,17 +39,28 @@ Public Class Bench
         WaitFor(Function() Saw("READY"))
     End Sub
 
-    ''' <summary>Whether the stand-in told a line that starts with Text.</summary>
+    ''' <summary>Whether the stand-in tells a line that starts with Text within five seconds.</summary>
     Public Function Saw(ByVal Text As String) As Boolean
+        Dim Deadline As Date = Now.AddSeconds(5)
+        Do Until Lines(Text).Length > 0 OrElse Now > Deadline
+            Threading.Thread.Sleep(20)
+        Loop
+        Return Lines(Text).Length > 0
+    End Function
+
+    ''' <summary>The lines the stand-in has told so far that start with Prefix.</summary>
+    Public Function Lines(ByVal Prefix As String) As String()
         SyncLock Told
-            Return Told.Any(Function(l) l.StartsWith(Text))
+            Return Told.Where(Function(l) l.StartsWith(Prefix)).ToArray()
         End SyncLock
     End Function
 
-    Public Sub Click(ByVal Button As Object)
-        Assert.True(Button.Visible And Button.Enabled, Button.Name & " is not offered")
-        Button.PerformClick()
-        Application.DoEvents()
+    ''' <summary>Clicks each button in turn, as the technician does.</summary>
+    Public Sub Click(ByVal ParamArray Buttons() As Object)
+        For Each Button As Object In Buttons
+            Assert.True(Button.Visible And Button.Enabled, Button.Name & " is not offered")
+            Button.PerformClick()
+        Next
     End Sub
 
     ''' <summary>Presses or releases a button as the mouse does.</summary>
@@ -57,7 +72,6 @@ Public Class Bench
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 10)
         Dim Deadline As Date = Now.AddSeconds(Seconds)
         Do Until Condition() OrElse Now > Deadline
-            Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
         Assert.True(Condition(), "waited " & Seconds & " s in vain")
@@ -65,24 +79,21 @@ Public Class Bench
 
     ''' <summary>Next on the model, then Next on the ignition step.</summary>
     Public Sub ToServiceMode(Optional ByVal Model As RadioButton = Nothing)
-        Click(If(Model, Form.btnRadioModel1))
-        Click(Form.btnStartApp_Next)
-        Click(Form.btnStartAppIgnitionOn_Next)
+        Click(If(Model, Form.btnRadioModel1), Form.btnStartApp_Next, Form.btnStartAppIgnitionOn_Next)
     End Sub
 
     ''' <summary>From the start to calibration step 3, the corner Up/Dn buttons.</summary>
-    Public Sub ToRideHeightStep()
-        ToServiceMode()
-        Click(Form.btnCalibration)
-        Click(Form.btnCalibration0_Yes)
-        Click(Form.btnCalibration2_Next)
+    Public Sub ToRideHeightStep(Optional ByVal Model As RadioButton = Nothing)
+        ToServiceMode(Model)
+        Click(Form.btnCalibration, Form.btnCalibration0_Yes, Form.btnCalibration2_Next)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Form.UpdateLabels_Active = False
-        WaitFor(Function() True)
-        Threading.Thread.Sleep(200)
-        Form.Dispose()
+        If Form IsNot Nothing Then
+            Form.UpdateLabels_Active = False
+            Threading.Thread.Sleep(200)
+            Form.Dispose()
+        End If
         If Socat IsNot Nothing AndAlso Not Socat.HasExited Then Socat.Kill()
         IO.File.Delete("COM" & Port)
     End Sub

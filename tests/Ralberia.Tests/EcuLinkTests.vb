@@ -88,10 +88,10 @@ Public Class EcuLinkTests
             Dim f As Form1 = Bench.Form
             Bench.ToRideHeightStep()
             Bench.WaitFor(Function() f.lblHeightSensorLFReadings.Text = "2.289 V")
-            Bench.Click(f.btnCalibration3_Next)
-            Bench.Click(f.btnCalibrate)
+            Bench.Click(f.btnCalibration3_Next, f.btnCalibrate)
             ' The 32 model settings (model1.ini starts with INI_OFR_LF = 10000), then the four ride heights.
-            Dim Block As String = Bench.Told.First(Function(l) l.StartsWith("EEPROM 3076 "))
+            Assert.True(Bench.Saw("EEPROM 3076 "))
+            Dim Block As String = Bench.Lines("EEPROM 3076 ").Single()
             Assert.StartsWith("EEPROM 3076 27-10-27-10", Block)
             Assert.EndsWith("75-30-75-30-75-30-75-30", Block)
             Assert.Equal(72, Block.Substring(12).Split("-"c).Length)
