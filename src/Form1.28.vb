@@ -58,7 +58,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CloseCommPort()
-        If m_CommPort IsNot Nothing Then m_CommPort.Close()
+        m_CommPort.Close()
     End Sub
 
     ''' <summary>
@@ -67,7 +67,7 @@ Partial Public Class Form1
     ''' not echo the command.
     ''' </summary>
     Private Function ECU_Command(ByVal ParamArray request() As Byte) As Integer
-        If m_CommPort Is Nothing OrElse m_CommPort.IsOpen = False Then Return -1
+        If m_CommPort.IsOpen = False Then Return -1
 
         resp_expected = 1 + ResponseByteCounts(request(0) - ECU_SET_MODE_CMD)
         If request(0) = ECU_READ_EEPROM_CMD Then resp_expected = resp_expected + request(3)
@@ -130,7 +130,7 @@ Partial Public Class Form1
     ''' Opens the port again first when it could not be opened before, so Retry tries it anew.
     ''' </summary>
     Private Function ECU_EnterServiceMode() As Integer
-        If m_CommPort Is Nothing OrElse m_CommPort.IsOpen = False Then OpenCommPort()
+        If m_CommPort.IsOpen = False Then OpenCommPort()
         Return ECU_SetMode(EcuMode.ECU_SERVICE_MODE)
     End Function
 

@@ -63,6 +63,11 @@ Public Class Bench
         Next
     End Sub
 
+    ''' <summary>The voltage a readings label shows.</summary>
+    Public Shared Function Volts(ByVal Reading As Label) As Double
+        Return CDbl(Reading.Text.Split(" "c)(0))
+    End Function
+
     ''' <summary>Presses or releases a button as the mouse does.</summary>
     Public Sub Mouse(ByVal Button As Button, ByVal Down As Boolean)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)

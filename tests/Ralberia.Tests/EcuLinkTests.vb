@@ -75,8 +75,12 @@ Public Class EcuLinkTests
         Using Bench As New Bench("2 1 1 0")
             Dim f As Form1 = Bench.Form
             Bench.ToRideHeightStep()
+            Bench.WaitFor(Function() f.lblHeightSensorLFReadings.Text = "2.289 V")
             Bench.Mouse(f.btnLF_Dn, True)
             Bench.WaitFor(Function() Bench.Saw("VALVES 17"))
+            ' The stand-in lowers the corner while its valve and the exhaust are open.
+            Bench.WaitFor(Function() Bench.Volts(f.lblHeightSensorLFReadings) < 2.2)
+            Assert.Equal("2.289 V", f.lblHeightSensorRFReadings.Text)
             Bench.Mouse(f.btnLF_Dn, False)
             Bench.WaitFor(Function() Bench.Saw("VALVES 0"))
         End Using

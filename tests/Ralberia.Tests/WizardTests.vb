@@ -1,8 +1,4 @@
 Public Class WizardTests
-    Private Shared Function Volts(ByVal Reading As Label) As Double
-        Return CDbl(Reading.Text.Split(" "c)(0))
-    End Function
-
     <Fact>
     Public Sub QuitEndsTheProgram()
         Using Bench As New Bench(Nothing, False)
@@ -39,11 +35,6 @@ Public Class WizardTests
             Assert.True(f.pnlReadings.Visible)
             Bench.Click(f.btnCalibration0_No, f.btnCalibration1_Next, f.btnCalibration0_Yes, f.btnCalibration2_Next)
             Bench.WaitFor(Function() f.lblHeightSensorRRReadings.Text = "2.289 V")
-            Bench.Mouse(f.btnRR_Dn, True)
-            Bench.WaitFor(Function() Volts(f.lblHeightSensorRRReadings) < 2.2)
-            Bench.Mouse(f.btnRR_Dn, False)
-            Bench.WaitFor(Function() Bench.Saw("VALVES 0"))
-            Assert.Equal("2.289 V", f.lblHeightSensorLFReadings.Text)
 
             Bench.Click(f.btnCalibration3_Next, f.btnCalibrate_HS_Only)
             Assert.Equal("System calibrated", f.lblProcedure.Text)
@@ -132,7 +123,7 @@ Public Class WizardTests
             Bench.Click(f.btnD_HSNMU0_Yes)
             Bench.WaitFor(Function() f.lblHeightSensorLFReadings.Text = "2.289 V")
             Bench.Mouse(f.btnLower, True)
-            Bench.WaitFor(Function() Volts(f.lblHeightSensorLFReadings) < 2.2)
+            Bench.WaitFor(Function() Bench.Volts(f.lblHeightSensorLFReadings) < 2.2)
             Bench.Mouse(f.btnLower, False)
             Assert.Equal("2.289 V", f.lblHeightSensorRFReadings.Text)
             Bench.Click(f.btnD_HSNMU1_Next, f.btnD_HSNMU2_Yes, f.btnD_HSNMU3_Next, f.btnD_HSNMU4_Yes, f.btnD_HSNMU5_Next, f.btnD_HSNMU6_Next, f.btnD_HSNMU7_Yes)
