@@ -257,6 +257,7 @@ Partial Public Class Form1
 		If intRet = -1 Then
 			MessageBox.Show("Communications error reading the model number")
 			StartApp()
+			Exit Sub
 		End If
 
 		' Family 1 needs major version 2 as well. Families 2 and 4 only need model 1. Family 2 has
@@ -411,12 +412,14 @@ Partial Public Class Form1
         If i = -1 Then
             MessageBox.Show("Communications error setting valves")
             StartApp()
+            Exit Sub
         End If
 
         i = ECU_ReadPressureSensor()
         If i = -1 Then
             MessageBox.Show("Communications error reading pressure sensor")
             StartApp()
+            Exit Sub
         End If
 
         intPSReading1 = ECU_Pressure
@@ -438,6 +441,7 @@ Partial Public Class Form1
         If i = -1 Then
             MessageBox.Show("Communications error reading pressure sensor")
             StartApp()
+            Exit Sub
         End If
 
         intPSReading2 = ECU_Pressure

@@ -143,7 +143,7 @@ Partial Public Class Form1
 	
 	''' <summary>
 	''' Yes continues with block placement (step 18). No leads to checking the sensor installation
-	''' (step 15).
+	''' (step 15). Back returns to step 7, as from levelling step 12.
 	''' </summary>
 	Private Sub Calibration14()
 		
@@ -193,6 +193,8 @@ Partial Public Class Form1
 		btnCalibration14_Yes.Enabled = False
 		btnCalibration14_No.Enabled = False
 		btnCalibration14_Back.Enabled = False
+		
+		Calibration7()
 		
 	End Sub
 	
@@ -561,10 +563,10 @@ Partial Public Class Form1
 			If intRet = -1 Then
 				MessageBox.Show("Communications error turning off compressor")
 				StartAppCalDiag()
+				Exit Sub
 			End If
 		End If
 		
-		' The menu below is built after the compressor step, whatever that step returned.
 		UpdateLabelsStart()
 		lblProcedure.Text = "Select a component to diagnose"
 		webBrowser.Navigate(strHelpPath & "Diagnostic.htm")
@@ -592,13 +594,13 @@ Partial Public Class Form1
 	Private Sub DiagnosticPS()
 		
 		' VB's Or does not short-circuit, so IsActiveFault(9) is queried even when
-		' bolPressureSensor is False. The note appears when there is no pressure sensor or fault 9
-		' is not active, and D_PSNMU7 runs in every case.
+		' bolPressureSensor is False. The note goes above D_PSNMU7's question when there is no
+		' pressure sensor or fault 9 is not active, and D_PSNMU7 runs in every case.
+		D_PSNMU7()
 		If bolPressureSensor = False Or IsActiveFault(9) = False Then
-			lblProcedure.Text = "This unit does not have any active pressure faults." & vbCrLf & vbCrLf
+			lblProcedure.Text = "This unit does not have any active pressure faults." & vbCrLf & vbCrLf & lblProcedure.Text
 		End If
 		
-		D_PSNMU7()
 		Exit Sub
 		
 	End Sub

@@ -637,6 +637,21 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub D_HSNMU13()
 
+        ' The valves of step 9 go on again, as Back from step 17 or 19, which turned them off, leads
+        ' here too.
+        ActivateCompressor = True
+        ActivateInlet = True
+        Select Case strCorner
+            Case "LF"
+                ActivateLF = True
+            Case "RF"
+                ActivateRF = True
+            Case "LR"
+                ActivateLR = True
+            Case "RR"
+                ActivateRR = True
+        End Select
+
         If intInletValves = 0 Then
             Me.lblProcedure.Text = "Is there > 10V at the " + strCorner + " corner pin output of the ECU?"
         Else

@@ -564,7 +564,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub D_PSNMU7()
-        lblProcedure.Text += "Is pressure sensor value within 0.5V to 4.5V?"
+        lblProcedure.Text = "Is pressure sensor value within 0.5V to 4.5V?"
         webBrowser.Navigate(strHelpPath + "D_PSNMU7.htm")
 
         btnD_PSNMU7_Yes.Visible = True

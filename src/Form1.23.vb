@@ -145,8 +145,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Next turns on the exhaust valve and only the selected corner's valve. strCorner must be LF,
-    ''' RF, LR or RR; with any other value only the exhaust flag is set. The flags are only set
-    ''' here. Steps 14, 15, 16 and 19 set the matching Deactivate flags.
+    ''' RF, LR or RR; with any other value only the exhaust flag is set. Step 13 sets the
+    ''' same flags again. Steps 14, 15, 16 and 19 set the matching Deactivate flags.
     ''' </summary>
     Private Sub btnD_HSNMD9_Next_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnD_HSNMD9_Next.Click
         btnD_HSNMD9_Next.Visible = False
@@ -311,6 +311,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub D_HSNMD13()
+        ' The valves of step 9 go on again, as Back from step 16 or 19, which turned them off, leads
+        ' here too.
+        ActivateExhaust = True
+        Select Case strCorner
+            Case "LF"
+                ActivateLF = True
+            Case "RF"
+                ActivateRF = True
+            Case "LR"
+                ActivateLR = True
+            Case "RR"
+                ActivateRR = True
+        End Select
         lblProcedure.Text = "Is there > 10V at the " & strCorner & " corner pin output of the ECU?"
         webBrowser.Navigate(strHelpPath & "D_HSNMD13.htm")
         btnD_HSNMD13_Yes.Visible = True

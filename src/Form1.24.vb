@@ -59,6 +59,7 @@ Partial Public Class Form1
         ' Records that D_HSOOR5 may be entered from here. The Back handler of D_HSOOR5 uses this
         ' value to return to step 0 rather than step 2.
         strStep = "D_HSOOR0"
+        strStepBeforeD_HSOOR5 = "D_HSOOR0"
 	End Sub
 	
 	Private Sub btnD_HSOOR0_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR0_Yes.Click
@@ -150,6 +151,7 @@ Partial Public Class Form1
         ' Overwrites the "D_HSOOR0" marker, so Back from D_HSOOR5 returns here once this step has
         ' been shown.
         strStep = "D_HSOOR2"
+        strStepBeforeD_HSOOR5 = "D_HSOOR2"
 	End Sub
 	
 	Private Sub btnD_HSOOR2_Yes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnD_HSOOR2_Yes.Click
@@ -236,8 +238,8 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub D_HSOOR5()
-        ' Reached from step 0 (Yes) or step 2 (No). Step 5 does not set strStep itself, so its
-        ' Back handler relies on the value the entering step left.
+        ' Reached from step 0 (Yes) or step 2 (No). Each records itself in strStepBeforeD_HSOOR5
+        ' for this step's Back handler.
         lblProcedure.Text = "Is " + strCorner + " height sensor mounting and linkage good?"
         webBrowser.Navigate(strHelpPath + "D_HSOOR5.htm")
         btnD_HSOOR5_Yes.Visible = True
@@ -275,10 +277,9 @@ Partial Public Class Form1
         btnD_HSOOR5_Yes.Enabled = False
         btnD_HSOOR5_No.Enabled = False
         btnD_HSOOR5_Back.Enabled = False
-        ' Any value other than "D_HSOOR0" returns to step 2. That includes "D_HSOOR10" and
-        ' "D_HSOOR11", which steps 10 and 11 write before their Back buttons lead to step 5 and
-        ' step 6.
-        If strStep = "D_HSOOR0" Then
+        ' strStep is not used here, as steps 10 and 11 overwrite it before their Back buttons lead
+        ' to step 5 and step 6.
+        If strStepBeforeD_HSOOR5 = "D_HSOOR0" Then
             D_HSOOR0()
         Else
             D_HSOOR2()
@@ -449,8 +450,7 @@ Partial Public Class Form1
         btnD_HSOOR10_Back.Visible = True
         btnD_HSOOR10_Next.Enabled = True
         btnD_HSOOR10_Back.Enabled = True
-        ' Records this step in strStep. From here Back goes to step 5, and Back from step 5 then
-        ' reaches step 2 because this value is not "D_HSOOR0".
+        ' Records this step in strStep for the Back button of step 16. From here Back goes to step 5.
         strStep = "D_HSOOR10"
 	End Sub
 	

@@ -230,10 +230,14 @@ Partial Public Class Form1
         '***************************************************
 
         'Top labels
-        lblHeightSensorLFReadings.Text = Format(CDbl(ECU_Height_LF * 5) / (256 * 256), "#0.000") + " V"
-        lblHeightSensorRFReadings.Text = Format(CDbl(ECU_Height_RF * 5) / (256 * 256), "#0.000") + " V"
-        lblHeightSensorRLReadings.Text = Format(CDbl(ECU_Height_LR * 5) / (256 * 256), "#0.000") + " V"
-        lblHeightSensorRRReadings.Text = Format(CDbl(ECU_Height_RR * 5) / (256 * 256), "#0.000") + " V"
+        ' This runs on the update thread, so the labels are set on the form's own thread, without
+        ' waiting for it, as UpdateLabelsStop holds that thread in Join.
+        BeginInvoke(New MethodInvoker(Sub()
+                                          lblHeightSensorLFReadings.Text = Format(CDbl(ECU_Height_LF * 5) / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRFReadings.Text = Format(CDbl(ECU_Height_RF * 5) / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRLReadings.Text = Format(CDbl(ECU_Height_LR * 5) / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRRReadings.Text = Format(CDbl(ECU_Height_RR * 5) / (256 * 256), "#0.000") + " V"
+                                      End Sub))
 
         ' Re-checked between reads so a stop request ends the refresh before the next ECU call.
         If UpdateLabels_Active = False Then
@@ -252,10 +256,12 @@ Partial Public Class Form1
                 UpdateLabels = nResult
                 Exit Function
             End If
-            lblPressAccel1Reading1.Text = "Accel 1: " + Format(CDbl(ECU_Accel_Xaxis * 5) / (256 * 256), "#0.000") + " V"
-            If intAccelerometers > 1 Then
-                lblAccel2Reading1.Text = "Accel 2: " + Format(CDbl(ECU_Accel_Yaxis * 5) / (256 * 256), "#0.000") + " V"
-            End If
+            BeginInvoke(New MethodInvoker(Sub()
+                                              lblPressAccel1Reading1.Text = "Accel 1: " + Format(CDbl(ECU_Accel_Xaxis * 5) / (256 * 256), "#0.000") + " V"
+                                              If intAccelerometers > 1 Then
+                                                  lblAccel2Reading1.Text = "Accel 2: " + Format(CDbl(ECU_Accel_Yaxis * 5) / (256 * 256), "#0.000") + " V"
+                                              End If
+                                          End Sub))
         End If
 
         If UpdateLabels_Active = False Then
@@ -272,7 +278,7 @@ Partial Public Class Form1
                 UpdateLabels = nResult
                 Exit Function
             End If
-            lblPressAccel1Reading4.Text = "Pressure: " + Format(CDbl(ECU_Pressure * 5) / (256 * 256), "#0.000") + " V"
+            BeginInvoke(New MethodInvoker(Sub() lblPressAccel1Reading4.Text = "Pressure: " + Format(CDbl(ECU_Pressure * 5) / (256 * 256), "#0.000") + " V"))
         End If
 
     End Function
@@ -548,6 +554,11 @@ Partial Public Class Form1
 #End Region
 
 #Region "OnApplicationExit"
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The update thread hands its readings to this form, so it stops while the form is still there.
+        UpdateLabelsStop()
+    End Sub
 
     Private Sub OnApplicationExit(ByVal sender As Object, ByVal e As EventArgs)
         ' ECU_ShutDown is called only when service mode was entered. The port is closed in every

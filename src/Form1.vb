@@ -425,6 +425,8 @@ Partial Public Class Form1
 
     Public intTick As Integer
     Public strStep As String
+    ''' <summary>D_HSOOR0 or D_HSOOR2, whichever led to D_HSOOR5, for its Back button.</summary>
+    Public strStepBeforeD_HSOOR5 As String
     ''' <summary>
     ''' This array has no size until it is ReDim'd and is Nothing before that, so indexing it or
     ''' calling UBound on it first throws.

@@ -9,6 +9,7 @@ Public Class Bench
     Public Form As Form1
     Public ReadOnly Port As Integer
     Private Socat As Process
+    Private ReadOnly BoxCloser As New Timer With {.Interval = 100}
     Private ReadOnly Told As New List(Of String)
 
     ''' <param name="Unit">The stand-in's FAMILY MODEL MAJOR MINOR [FAULT ...], or Nothing for no ECU.</param>
@@ -37,6 +38,23 @@ Public Class Bench
         AddHandler Socat.ErrorDataReceived, Sub(s, e) If e.Data IsNot Nothing Then SyncLock Told : Told.Add(e.Data) : End SyncLock
         Socat.BeginErrorReadLine()
         WaitFor(Function() Saw("READY"))
+    End Sub
+
+    ''' <summary>Pulls the cable: the stand-in and its end of the line go.</summary>
+    Public Sub StopEcu()
+        If Socat Is Nothing OrElse Socat.HasExited Then Exit Sub
+        Socat.Kill()
+        Socat.WaitForExit()
+    End Sub
+
+    ''' <summary>From now on closes each message box the program shows, as its OK button does.</summary>
+    Public Sub AnswerMessageBoxes()
+        AddHandler BoxCloser.Tick, Sub()
+                                       For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(b) b IsNot Form).ToArray()
+                                           Box.Close()
+                                       Next
+                                   End Sub
+        BoxCloser.Start()
     End Sub
 
     ''' <summary>Whether the stand-in tells a line that starts with Text within five seconds.</summary>
@@ -74,9 +92,11 @@ Public Class Bench
         GetType(Control).GetMethod(If(Down, "OnMouseDown", "OnMouseUp"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Button, {e})
     End Sub
 
+    ''' <summary>Waits as the program's message loop does, so the readings the update thread hands on are shown.</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 10)
         Dim Deadline As Date = Now.AddSeconds(Seconds)
         Do Until Condition() OrElse Now > Deadline
+            Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
         Assert.True(Condition(), "waited " & Seconds & " s in vain")
@@ -99,7 +119,8 @@ Public Class Bench
             Threading.Thread.Sleep(200)
             Form.Dispose()
         End If
-        If Socat IsNot Nothing AndAlso Not Socat.HasExited Then Socat.Kill()
+        BoxCloser.Dispose()
+        StopEcu()
         IO.File.Delete("COM" & Port)
     End Sub
 End Class

@@ -68,6 +68,15 @@ Public Class EcuLinkTests
             Assert.DoesNotContain("Pressure not rising.", Bench.Form.lblProcedure.Text)
             Assert.True(Bench.Form.btnCalibration.Visible)
         End Using
+        Using Bench As New Bench("4 1 1 0"), CableOff As New Timer With {.Interval = 2000}
+            ' The cable comes off during the 15 s wait: the wizard starts over and goes no further.
+            AddHandler CableOff.Tick, Sub() Bench.StopEcu()
+            CableOff.Start()
+            Bench.AnswerMessageBoxes()
+            Bench.ToServiceMode()
+            Assert.True(Bench.Form.btnStartApp_Next.Visible)
+            Assert.False(Bench.Form.btnDiagnostic.Visible)
+        End Using
     End Sub
 
     <Fact>

@@ -33,8 +33,11 @@ Public Class WizardTests
             Bench.ToServiceMode()
             Bench.Click(f.btnCalibration)
             Assert.True(f.pnlReadings.Visible)
+            Dim ShownBy As Threading.Thread = Nothing
+            AddHandler f.lblHeightSensorRRReadings.TextChanged, Sub() ShownBy = Threading.Thread.CurrentThread
             Bench.Click(f.btnCalibration0_No, f.btnCalibration1_Next, f.btnCalibration0_Yes, f.btnCalibration2_Next)
             Bench.WaitFor(Function() f.lblHeightSensorRRReadings.Text = "2.289 V")
+            Assert.Same(Threading.Thread.CurrentThread, ShownBy)
 
             Bench.Click(f.btnCalibration3_Next, f.btnCalibrate_HS_Only)
             Assert.Equal("System calibrated", f.lblProcedure.Text)
@@ -131,7 +134,14 @@ Public Class WizardTests
 
             Bench.Click(f.btnHeightSensors, f.btnRF, f.btnDown)
             Assert.Equal("Is RF height sensor value within 0.5V to 4.5V?", f.lblProcedure.Text)
-            Bench.Click(f.btnD_HSNMD0_Yes, f.btnD_HSNMD1_Next, f.btnD_HSNMD2_Yes, f.btnD_HSNMD3_Next, f.btnD_HSNMD4_Yes, f.btnD_HSNMD5_Next, f.btnD_HSNMD6_Next, f.btnD_HSNMD7_Yes)
+            Bench.Click(f.btnD_HSNMD0_Yes, f.btnD_HSNMD1_Next, f.btnD_HSNMD2_Yes, f.btnD_HSNMD3_Next, f.btnD_HSNMD4_Yes, f.btnD_HSNMD5_Next, f.btnD_HSNMD6_Next, f.btnD_HSNMD7_No)
+            ' Step 9 opens the exhaust and RF valves, the faulty-wire step closes them, and going back
+            ' to measure the ECU's output opens them again.
+            Bench.Click(f.btnD_HSNMD8_Next, f.btnD_HSNMD9_Next, f.btnD_HSNMD10_No, f.btnD_HSNMD13_Yes)
+            Bench.WaitFor(Function() Not (f.DeactivateExhaust Or f.DeactivateRF) AndAlso Bench.Lines("VALVES").Last() = "VALVES 0")
+            Bench.Click(f.btnD_HSNMD16_Back)
+            Bench.WaitFor(Function() Bench.Lines("VALVES").Last() = "VALVES 18")
+            Bench.Click(f.btnD_HSNMD13_Yes, f.btnD_HSNMD16_Next, f.btnD_HSNMD17_Next, f.btnD_HSNMD18_Yes)
             Assert.True(f.btnHeightSensors.Visible And f.btnDiagnostics_Back.Visible)
         End Using
     End Sub
@@ -143,10 +153,15 @@ Public Class WizardTests
             Bench.ToServiceMode()
             Bench.Click(f.btnDiagnostic, f.btnHeightSensors, f.btnLF)
             Assert.Equal("Is LF height sensor value less than 0.5V or greater than 4.5V?", f.lblProcedure.Text)
-            Bench.Click(f.btnD_HSOOR0_No, f.btnD_HSOOR1_Next, f.btnD_HSOOR2_Yes, f.btnD_HSOOR3_Next, f.btnDiagnostics_Back)
+            Bench.Click(f.btnD_HSOOR0_Yes, f.btnD_HSOOR5_No, f.btnD_HSOOR10_Back, f.btnD_HSOOR5_Back)
+            Assert.True(f.btnD_HSOOR0_No.Visible)
+            Bench.Click(f.btnD_HSOOR0_No, f.btnD_HSOOR1_Next, f.btnD_HSOOR2_Yes, f.btnD_HSOOR3_Next)
+            ' The right front sensor's wiring fault, found through the +5 V question.
+            Bench.Click(f.btnHeightSensors, f.btnRF, f.btnD_HSOOR0_Yes, f.btnD_HSOOR5_Yes, f.btnD_HSOOR6_Yes, f.btnD_HSOOR7_Next, f.btnD_HSOOR8_No, f.btnD_HSOOR12_No, f.btnD_HSOOR17_Yes, f.btnD_HSOOR14_Next, f.btnD_HSOOR16_Next, f.btnD_HSOOR18_Yes, f.btnDiagnostics_Back)
             Assert.True(Bench.Saw("EEPROM 3180 00-00-00"))
             Assert.DoesNotContain("Left front sensor.", f.lblProcedure.Text)
-            Assert.Contains("Right front sensor." & vbCrLf & "Accelerometer X axis.", f.lblProcedure.Text)
+            Assert.DoesNotContain("Right front sensor.", f.lblProcedure.Text)
+            Assert.Contains("Accelerometer X axis.", f.lblProcedure.Text)
             Assert.False(f.btnCalibration.Visible)
         End Using
     End Sub
@@ -158,6 +173,8 @@ Public Class WizardTests
             Bench.ToServiceMode()
             Bench.Click(f.btnDiagnostic, f.btnPressureSensors)
             Assert.EndsWith("Is pressure sensor value within 0.5V to 4.5V?", f.lblProcedure.Text)
+            Bench.Click(f.btnD_PSNMU7_Yes, f.btnD_PSNMU0_Back)
+            Assert.Equal("Is pressure sensor value within 0.5V to 4.5V?", f.lblProcedure.Text)
             Bench.Click(f.btnD_PSNMU7_Yes)
             Bench.WaitFor(Function() Bench.Lines("VALVES").Last() = "VALVES 0")
             Bench.Click(f.btnCompressor)
@@ -165,6 +182,13 @@ Public Class WizardTests
             Bench.Click(f.btnD_PSNMU0_Next, f.btnD_PSNMU1_Yes, f.btnD_PSNMU2_Yes, f.btnD_PSNMU3_Next, f.btnDiagnostics_Back)
             Assert.DoesNotContain("Compressor.", f.lblProcedure.Text)
             Assert.True(f.btnCalibration.Visible)
+
+            ' Without the ECU the compressor cannot be turned off, so the menu stays.
+            Bench.StopEcu()
+            Bench.AnswerMessageBoxes()
+            Bench.Click(f.btnDiagnostic)
+            Assert.True(f.btnCalibration.Visible)
+            Assert.False(f.btnPressureSensors.Visible)
         End Using
     End Sub
 
