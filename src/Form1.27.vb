@@ -496,6 +496,8 @@ Partial Public Class Form1
                 Catch ex As InvalidOperationException
                     ' Under Mono this thread's DoEvents also reads the form's window events, and can
                     ' meet a window list that the UI thread is changing. The next pass reads on.
+                Catch ex As NullReferenceException
+                    ' The same race can also show as a NullReferenceException.
                 End Try
             End While
 
