@@ -1,11 +1,6 @@
 Option Strict On
 Option Explicit On 
 
-Imports System.IO.Ports
-Imports System.Drawing.Printing
-Imports System.ComponentModel
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,11 +1,5 @@
 Option Strict Off
 Option Explicit On 
-Imports System.Threading.Thread
-Imports System.Runtime.InteropServices
-Imports AxSHDocVw
-Imports SHDocVw
-Imports System.Media
-Imports Scripting
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

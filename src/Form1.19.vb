@@ -1,9 +1,3 @@
-Imports WMPLib
-Imports System.Web
-Imports Microsoft.Win32
-Imports ScriptSample.LogParser
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,10 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-Imports System
-Imports System.IO.Ports
-Imports System.Data.OleDb
-Imports SHDocVw
-Imports System.Drawing.Color
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,11 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.OleDb
-Imports SHDocVw
-Imports System.Threading
-Imports System.Web
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
