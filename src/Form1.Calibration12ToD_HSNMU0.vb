@@ -593,11 +593,11 @@ Partial Public Class Form1
 	
 	Private Sub DiagnosticPS()
 		
-		' VB's Or does not short-circuit, so IsActiveFault(9) is queried even when
+		' VB's Or does not short-circuit, so the compressor fault is queried even when
 		' bolPressureSensor is False. The note goes above D_PSNMU7's question when there is no
-		' pressure sensor or fault 9 is not active, and D_PSNMU7 runs in every case.
+		' pressure sensor or the compressor fault is not active, and D_PSNMU7 runs in every case.
 		D_PSNMU7()
-		If bolPressureSensor = False Or IsActiveFault(9) = False Then
+		If bolPressureSensor = False Or IsActiveFault(EcuFaults.F_ECU_COMPRESSOR) = False Then
 			lblProcedure.Text = "This unit does not have any active pressure faults." & vbCrLf & vbCrLf & lblProcedure.Text
 		End If
 		
@@ -639,11 +639,11 @@ Partial Public Class Form1
 		Dim bolAx As Boolean
 		Dim bolAy As Boolean
 		
-		bolAx = IsActiveFault(18)
+		bolAx = IsActiveFault(EcuFaults.F_ECU_ACCELEROMETER_XAXIS)
 		' Fault 19 is only checked when more than one accelerometer is fitted, so a
 		' single-accelerometer unit never reports Y.
 		If intAccelerometers > 1 Then
-			bolAy = IsActiveFault(19)
+			bolAy = IsActiveFault(EcuFaults.F_ECU_ACCELEROMETER_YAXIS)
 		Else
 			bolAy = False
 		End If

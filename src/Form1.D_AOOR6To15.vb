@@ -372,8 +372,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub D_AOOR_Done()
         'Clear the accel sensor faults
-        ClearFault(18)
-        ClearFault(19)
+        ClearFault(EcuFaults.F_ECU_ACCELEROMETER_XAXIS)
+        ClearFault(EcuFaults.F_ECU_ACCELEROMETER_YAXIS)
 
         strCorner = ""
         strDirection = ""
@@ -654,7 +654,7 @@ Partial Public Class Form1
         btnLR.Enabled = False
         ' Active fault 15 sends the flow into D_HSOOR0. Otherwise the technician picks a direction
         ' of movement next.
-        If IsActiveFault(15) Then
+        If IsActiveFault(EcuFaults.F_ECU_RF_SENSOR) Then
             lblProcedure.Text = "This corner is reporting a Sensor Out of Range fault"
             D_HSOOR0()
         Else

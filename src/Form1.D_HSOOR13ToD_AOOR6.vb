@@ -323,13 +323,13 @@ Partial Public Class Form1
     Private Sub D_HSOOR_Done()
         Select Case strCorner
             Case "LF"
-                ClearFault(14)
+                ClearFault(EcuFaults.F_ECU_LF_SENSOR)
             Case "RF"
-                ClearFault(15)
+                ClearFault(EcuFaults.F_ECU_RF_SENSOR)
             Case "LR"
-                ClearFault(16)
+                ClearFault(EcuFaults.F_ECU_LR_SENSOR)
             Case "RR"
-                ClearFault(17)
+                ClearFault(EcuFaults.F_ECU_RR_SENSOR)
         End Select
         ' The reset must come after the Select Case, because the Select reads strCorner to pick
         ' the fault.

@@ -308,7 +308,7 @@ Partial Public Class Form1
 
         ' The fault is cleared only after the technician confirms the repair with Next; Back from
         ' a repair step never reaches here.
-        ClearFault(9)
+        ClearFault(EcuFaults.F_ECU_COMPRESSOR)
         Diagnostic()
     End Sub
 

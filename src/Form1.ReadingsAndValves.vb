@@ -3,14 +3,6 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "class Data"
-
-#End Region
-
-#Region "Controls"
-
-#End Region
-
 #Region "Corners Enum"
 
     Public Enum Corners
@@ -300,8 +292,7 @@ Partial Public Class Form1
         End If
 
         ' Each pass starts from ValveControlState and ORs one bit in or ANDs one bit out. The bits
-        ' are LF 1, RF 2, LR 4, RR 8, exhaust 16, inlet 32, compressor 64. Each AND mask is 255
-        ' minus that bit, for example 223 = 255 - 32 for the inlet.
+        ' are LF 1, RF 2, LR 4, RR 8, exhaust 16, inlet 32, compressor 64.
         bChange = False
 
         'Set desired control states
@@ -314,14 +305,14 @@ Partial Public Class Form1
             ' stays set for the next pass.
             ActivateInlet = False
             If intInletValves > 0 Then
-                ucvTemp = ucvTemp Or CByte(32)
+                ucvTemp = ucvTemp Or IN_VALVE_MASK
                 bChange = True
             End If
 
         ElseIf DeactivateInlet = True Then
             DeactivateInlet = False
             If intInletValves > 0 Then
-                ucvTemp = ucvTemp And CByte(223)
+                ucvTemp = ucvTemp And Not IN_VALVE_MASK
                 bChange = True
             End If
 
@@ -330,12 +321,12 @@ Partial Public Class Form1
         'Exhaust Valve
         If ActivateExhaust = True Then
             ActivateExhaust = False
-            ucvTemp = ucvTemp Or CByte(16)
+            ucvTemp = ucvTemp Or EX_VALVE_MASK
             bChange = True
 
         ElseIf DeactivateExhaust = True Then
             DeactivateExhaust = False
-            ucvTemp = ucvTemp And CByte(239)
+            ucvTemp = ucvTemp And Not EX_VALVE_MASK
             bChange = True
 
         End If
@@ -343,12 +334,12 @@ Partial Public Class Form1
         'LF Valve
         If ActivateLF = True Then
             ActivateLF = False
-            ucvTemp = ucvTemp Or CByte(1)
+            ucvTemp = ucvTemp Or LF_VALVE_MASK
             bChange = True
 
         ElseIf DeactivateLF = True Then
             DeactivateLF = False
-            ucvTemp = ucvTemp And CByte(254)
+            ucvTemp = ucvTemp And Not LF_VALVE_MASK
             bChange = True
 
         End If
@@ -356,12 +347,12 @@ Partial Public Class Form1
         'RF Valve
         If ActivateRF = True Then
             ActivateRF = False
-            ucvTemp = ucvTemp Or CByte(2)
+            ucvTemp = ucvTemp Or RF_VALVE_MASK
             bChange = True
 
         ElseIf DeactivateRF = True Then
             DeactivateRF = False
-            ucvTemp = ucvTemp And CByte(253)
+            ucvTemp = ucvTemp And Not RF_VALVE_MASK
             bChange = True
 
         End If
@@ -369,12 +360,12 @@ Partial Public Class Form1
         'LR Valve
         If ActivateLR = True Then
             ActivateLR = False
-            ucvTemp = ucvTemp Or CByte(4)
+            ucvTemp = ucvTemp Or LR_VALVE_MASK
             bChange = True
 
         ElseIf DeactivateLR = True Then
             DeactivateLR = False
-            ucvTemp = ucvTemp And CByte(251)
+            ucvTemp = ucvTemp And Not LR_VALVE_MASK
             bChange = True
 
         End If
@@ -383,12 +374,12 @@ Partial Public Class Form1
 
         If ActivateRR = True Then
             ActivateRR = False
-            ucvTemp = ucvTemp Or CByte(8)
+            ucvTemp = ucvTemp Or RR_VALVE_MASK
             bChange = True
 
         ElseIf DeactivateRR = True Then
             DeactivateRR = False
-            ucvTemp = ucvTemp And CByte(247)
+            ucvTemp = ucvTemp And Not RR_VALVE_MASK
             bChange = True
 
         End If
@@ -399,14 +390,14 @@ Partial Public Class Form1
             ' The compressor bit is changed only when a compressor is fitted. The request is still
             ' consumed either way.
             If intCompressors > 0 Then
-                ucvTemp = ucvTemp Or CByte(64)
+                ucvTemp = ucvTemp Or CMP_CTL_MASK
                 bChange = True
             End If
 
         ElseIf DeactivateCompressor = True Then
             DeactivateCompressor = False
             If intCompressors > 0 Then
-                ucvTemp = ucvTemp And CByte(191)
+                ucvTemp = ucvTemp And Not CMP_CTL_MASK
                 bChange = True
             End If
         End If

@@ -351,13 +351,13 @@ Partial Public Class Form1
 			intFaultID = arrActiveFaults(i)
 
 			Select Case intFaultID
-				Case 0
+				Case EcuFaults.F_ECU_EEPROM_WRITE_MAXTRIES
 					strCriticalFaults = strCriticalFaults & vbCrLf & "EEPROM write max tries"
-				Case 1
+				Case EcuFaults.F_ECU_EEPROM_READ_MAXTRIES
 					strCriticalFaults = strCriticalFaults & vbCrLf & "EEPROM read max tries"
-                Case 4
+                Case EcuFaults.F_ECU_USER_SELECT_SWITCH_ERROR
                     strCriticalFaults = strCriticalFaults & vbCrLf & "User select switch error"
-                Case 5
+                Case EcuFaults.F_ECU_LED_DISPLAY_FAULT
                     strCriticalFaults = strCriticalFaults & vbCrLf & "LED display state"
 			End Select
 		Next
@@ -497,21 +497,21 @@ Partial Public Class Form1
 			Select Case intFaultCode
 				' Code 3 is listed here but does not appear in the check below, so calibration is
 				' still offered when it is active.
-				Case 3
+				Case EcuFaults.F_ECU_NO_VALID_CALIBRATIONS
 					strFaults = strFaults & vbCrLf & "No valid calibrations."
-				Case 9
+				Case EcuFaults.F_ECU_COMPRESSOR
 					strFaults = strFaults & vbCrLf & "Compressor."
-                Case 14
+                Case EcuFaults.F_ECU_LF_SENSOR
                     strFaults = strFaults & vbCrLf & "Left front sensor."
-                Case 15
+                Case EcuFaults.F_ECU_RF_SENSOR
                     strFaults = strFaults & vbCrLf & "Right front sensor."
-                Case 16
+                Case EcuFaults.F_ECU_LR_SENSOR
                     strFaults = strFaults & vbCrLf & "Left rear sensor."
-                Case 17
+                Case EcuFaults.F_ECU_RR_SENSOR
                     strFaults = strFaults & vbCrLf & "Right rear sensor."
-                Case 18
+                Case EcuFaults.F_ECU_ACCELEROMETER_XAXIS
                     strFaults = strFaults & vbCrLf & "Accelerometer X axis."
-                Case 19
+                Case EcuFaults.F_ECU_ACCELEROMETER_YAXIS
                     strFaults = strFaults & vbCrLf & "Accelerometer Y axis."
             End Select
         Next
@@ -525,10 +525,10 @@ Partial Public Class Form1
 
         ' Any sensor or compressor fault, or pressure that did not rise, hides Calibration.
         ' Diagnostic and Done are always offered.
-        If IsActiveFault(9) Or IsActiveFault(14) Or _
-         IsActiveFault(15) Or IsActiveFault(16) Or _
-         IsActiveFault(17) Or IsActiveFault(18) Or _
-         IsActiveFault(19) Or bolPressureSensor = True Then
+        If IsActiveFault(EcuFaults.F_ECU_COMPRESSOR) Or IsActiveFault(EcuFaults.F_ECU_LF_SENSOR) Or _
+         IsActiveFault(EcuFaults.F_ECU_RF_SENSOR) Or IsActiveFault(EcuFaults.F_ECU_LR_SENSOR) Or _
+         IsActiveFault(EcuFaults.F_ECU_RR_SENSOR) Or IsActiveFault(EcuFaults.F_ECU_ACCELEROMETER_XAXIS) Or _
+         IsActiveFault(EcuFaults.F_ECU_ACCELEROMETER_YAXIS) Or bolPressureSensor = True Then
 
             lblProcedure.Text = lblProcedure.Text & vbCrLf & vbCrLf & "ECU must be Diagnosed"
             btnCalibration.Visible = False
