@@ -225,10 +225,10 @@ Partial Public Class Form1
         ' This runs on the update thread, so the labels are set on the form's own thread, without
         ' waiting for it, as UpdateLabelsStop holds that thread in Join.
         BeginInvoke(New MethodInvoker(Sub()
-                                          lblHeightSensorLFReadings.Text = Format(CDbl(ECU_Height_LF * 5) / (256 * 256), "#0.000") + " V"
-                                          lblHeightSensorRFReadings.Text = Format(CDbl(ECU_Height_RF * 5) / (256 * 256), "#0.000") + " V"
-                                          lblHeightSensorRLReadings.Text = Format(CDbl(ECU_Height_LR * 5) / (256 * 256), "#0.000") + " V"
-                                          lblHeightSensorRRReadings.Text = Format(CDbl(ECU_Height_RR * 5) / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorLFReadings.Text = Format(ECU_Height_LF * 5 / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRFReadings.Text = Format(ECU_Height_RF * 5 / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRLReadings.Text = Format(ECU_Height_LR * 5 / (256 * 256), "#0.000") + " V"
+                                          lblHeightSensorRRReadings.Text = Format(ECU_Height_RR * 5 / (256 * 256), "#0.000") + " V"
                                       End Sub))
 
         ' Re-checked between reads so a stop request ends the refresh before the next ECU call.
@@ -249,9 +249,9 @@ Partial Public Class Form1
                 Exit Function
             End If
             BeginInvoke(New MethodInvoker(Sub()
-                                              lblPressAccel1Reading1.Text = "Accel 1: " + Format(CDbl(ECU_Accel_Xaxis * 5) / (256 * 256), "#0.000") + " V"
+                                              lblPressAccel1Reading1.Text = "Accel 1: " + Format(ECU_Accel_Xaxis * 5 / (256 * 256), "#0.000") + " V"
                                               If intAccelerometers > 1 Then
-                                                  lblAccel2Reading1.Text = "Accel 2: " + Format(CDbl(ECU_Accel_Yaxis * 5) / (256 * 256), "#0.000") + " V"
+                                                  lblAccel2Reading1.Text = "Accel 2: " + Format(ECU_Accel_Yaxis * 5 / (256 * 256), "#0.000") + " V"
                                               End If
                                           End Sub))
         End If
@@ -270,7 +270,7 @@ Partial Public Class Form1
                 UpdateLabels = nResult
                 Exit Function
             End If
-            BeginInvoke(New MethodInvoker(Sub() lblPressAccel1Reading4.Text = "Pressure: " + Format(CDbl(ECU_Pressure * 5) / (256 * 256), "#0.000") + " V"))
+            BeginInvoke(New MethodInvoker(Sub() lblPressAccel1Reading4.Text = "Pressure: " + Format(ECU_Pressure * 5 / (256 * 256), "#0.000") + " V"))
         End If
 
     End Function
