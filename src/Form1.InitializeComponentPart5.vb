@@ -520,6 +520,4 @@ Partial Public Class Form1
 
     End Sub
 
-#Region "Windows Form Designer generated code "
-#End Region
 End Class
